@@ -1,0 +1,13 @@
+Public Class TitleBarTests
+
+    <Fact>
+    Public Sub MovingTheMouseOverTheTitleBarLeavesTheProgramRunning()
+        Using vdj As New Vdj
+            Dim form = vdj.Start()
+            Vdj.Mouse(form.bara_panel, "OnMouseMove", MouseButtons.Left)
+            vdj.Pump(Function() True)
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+End Class
