@@ -351,6 +351,9 @@ Partial Public Class Form1
         Else
             skin_Default()
         End If
+        ' X11 has no zero-width windows, so Mono widens the closed skin box to 1 when its handle is made,
+        ' and BTN_Colors_Click opens it only from 0.
+        SkinGroupBox.Width = 0
 
         ''''''''''''''''' elegxos otan iparxei ton fakelo vdj beta gia na emfanistei to checkbox(beta) ''''''''''''''''''''''
         If My.Computer.FileSystem.FileExists(RunFolder & "\" & vdjbeta_EXE & ".exe") Or My.Computer.FileSystem.FileExists(RunFolder64 & "\" & vdj64beta_EXE & ".exe") Then
