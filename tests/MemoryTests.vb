@@ -23,6 +23,7 @@ Public Class MemoryTests
             Assert.Equal("Club", vdj.Memo("buttonA"))
 
             OpenSlot(vdj, form)
+            vdj.Pump(Function() form.Clear_Mem_but.Visible)
             Assert.Equal("Set Memory 1", form.Label7.Text)
             form.Clear_Mem_but.PerformClick()
             Assert.Equal("Memory is Empty", form.memory1.Text)

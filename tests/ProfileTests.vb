@@ -38,6 +38,20 @@ Public Class ProfileTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CreateWhileVirtualDJRunsClosesItAndThenSaves()
+        Using vdj As New Vdj(standIn:=True)
+            Dim form = vdj.Start()
+            Dim running = Process.Start(Path.Combine(vdj.Run64, "virtualdj8.exe"))
+            vdj.Pump(Function() Process.GetProcessesByName("virtualdj8").Length > 0)
+            vdj.Answer(DialogResult.Yes)
+            Create(vdj, form, "Club")
+            vdj.Pump(Function() vdj.Said.Last() = "new profile was saved!")
+            Assert.True(running.HasExited)
+            Assert.Equal(Vdj.Sample(), File.ReadAllText(Path.Combine(vdj.Profiles, "Club.sdm")))
+        End Using
+    End Sub
+
     Private Shared Function Text(file As String, element As String) As String
         Dim doc As New XmlDocument
         doc.Load(file)
@@ -92,6 +106,19 @@ Public Class ProfileTests
             Assert.Equal({"Deleted Club profile?", "Deleted Club profile?", "Deleted Profile!"}, vdj.Said)
             Assert.False(File.Exists(profile))
             Assert.Empty(form.COMPO_BOX_NAME_PROFF.Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadAndDeleteOfAMissingProfileSaySoAndLeaveSettingsAlone()
+        Using vdj As New Vdj
+            Dim form = vdj.Start()
+            form.COMPO_BOX_NAME_PROFF.Text = "Gone"
+            form.BTN_LOAD.PerformClick()
+            form.COMPO_BOX_NAME_PROFF.Text = "Gone"
+            form.BTN_DELETE.PerformClick()
+            Assert.Equal({"This Profile Not Exist!", "Profile Not Exist!"}, vdj.Said)
+            Assert.Equal(Vdj.Sample(), File.ReadAllText(Path.Combine(vdj.Home, "settings.xml")))
         End Using
     End Sub
 
