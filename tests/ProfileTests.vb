@@ -52,12 +52,6 @@ Public Class ProfileTests
         End Using
     End Sub
 
-    Private Shared Function Text(file As String, element As String) As String
-        Dim doc As New XmlDocument
-        doc.Load(file)
-        Return doc.GetElementsByTagName(element)(0)?.InnerText
-    End Function
-
     <Fact>
     Public Sub LoadPutsTheProfileInPlaceKeepingTheLiveBrowserValues()
         Using vdj As New Vdj
@@ -71,21 +65,21 @@ Public Class ProfileTests
             form.COMPO_BOX_NAME_PROFF.Text = "Gig"
             form.BTN_LOAD.PerformClick()
             Assert.Equal("Profile updated!" & vbCrLf & vbCrLf & "Open Virtual Dj 8 ?", vdj.Said.Last())
-            Assert.Equal("gig", Text(live, "skin"))
-            Assert.Equal("5308", Text(live, "lastUsedBuild"))
-            Assert.Equal("/music/house", Text(live, "lastSelectedFolder"))
-            Assert.Equal("title,artist,bpm", Text(live, "browserColumns"))
+            Assert.Equal("gig", Vdj.Text(live, "skin"))
+            Assert.Equal("5308", Vdj.Text(live, "lastUsedBuild"))
+            Assert.Equal("/music/house", Vdj.Text(live, "lastSelectedFolder"))
+            Assert.Equal("title,artist,bpm", Vdj.Text(live, "browserColumns"))
             For Each section In {"rootFoldersLocation", "settingPage", "sideView", "internalPluginLocations", "pluginBanks",
                                  "browserSort", "browserGridColumns", "quickFilters", "colorRules"}
-                Assert.Equal("", Text(profile, section))
+                Assert.Equal("", Vdj.Text(profile, section))
             Next
 
             form.CheckBox1.Checked = False
             File.WriteAllText(live, Vdj.Sample())
             form.COMPO_BOX_NAME_PROFF.Text = "Gig"
             form.BTN_LOAD.PerformClick()
-            Assert.Equal("gig", Text(live, "browserColumns"))
-            Assert.Equal("options", Text(live, "settingPage"))
+            Assert.Equal("gig", Vdj.Text(live, "browserColumns"))
+            Assert.Equal("options", Vdj.Text(live, "settingPage"))
         End Using
     End Sub
 

@@ -18,14 +18,13 @@ Public Class Vdj
     ''' <summary>The run folders hold empty files under these names unless <paramref name="standIn"/>
     ''' asks for copies of the stand-in VirtualDJ that can be started.</summary>
     Public Sub New(Optional standIn As Boolean = False)
-        For Each folder In {Home, Run32, Run64}
+        For Each folder In {Run32, Run64}
             Directory.CreateDirectory(folder)
-            If folder <> Home Then
-                For Each name In {"virtualdj8.exe", "virtualdj8 beta.exe"}
-                    If standIn Then File.Copy(Path.Combine(Stubs, "bin", "virtualdj8.exe"), Path.Combine(folder, name)) Else File.WriteAllText(Path.Combine(folder, name), "")
-                Next
-            End If
+            For Each name In {"virtualdj8.exe", "virtualdj8 beta.exe"}
+                If standIn Then File.Copy(Path.Combine(Stubs, "bin", "virtualdj8.exe"), Path.Combine(folder, name)) Else File.WriteAllText(Path.Combine(folder, name), "")
+            Next
         Next
+        Directory.CreateDirectory(Home)
         File.WriteAllText(Path.Combine(Home, "settings.xml"), Sample())
         Dim key = "HKEY_CURRENT_USER\Software\VirtualDJ"
         Microsoft.Win32.Registry.SetValue(key, "HomeFolder", Home)
@@ -58,12 +57,10 @@ Public Class Vdj
         Return form
     End Function
 
-    ''' <summary>The answers, in order, to the next Yes/No message boxes; a box with only OK is answered
-    ''' OK, and a Yes/No box with no answer left is answered No.</summary>
-    Public Sub Answer(ParamArray results As DialogResult())
-        For Each result In results
-            answers.Enqueue(result)
-        Next
+    ''' <summary>The answer to the next Yes/No message box; a box with only OK is answered OK, and a Yes/No
+    ''' box with no answer left is answered No.</summary>
+    Public Sub Answer(result As DialogResult)
+        answers.Enqueue(result)
     End Sub
 
     ''' <summary>Pumps the form's messages and timers until <paramref name="done"/> holds, or fails after
@@ -97,10 +94,15 @@ Public Class Vdj
             Invoke(control, {New MouseEventArgs(button, 1, 5, 5, 0)})
     End Sub
 
-    Public Function Memo(element As String) As String
+    ''' <summary>The text of the first element of this name in an XML file, or Nothing.</summary>
+    Public Shared Function Text(file As String, element As String) As String
         Dim doc As New XmlDocument
-        doc.Load(Path.Combine(Profiles, "memo"))
-        Return doc.SelectSingleNode("/Memory/" & element).InnerText
+        doc.Load(file)
+        Return doc.GetElementsByTagName(element)(0)?.InnerText
+    End Function
+
+    Public Function Memo(element As String) As String
+        Return Text(Path.Combine(Profiles, "memo"), element)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
