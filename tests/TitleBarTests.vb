@@ -10,4 +10,14 @@ Public Class TitleBarTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheExitButtonClosesTheProgram()
+        Using vdj As New Vdj
+            Dim form = vdj.Start()
+            form.btnExit.PerformClick()
+            vdj.Pump(Function() True)
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
 End Class
