@@ -242,7 +242,7 @@ Partial Public Class Form1
                 ' those of MsgBoxResult, so these comparisons hold.
                 Dim result As MsgBoxResult = MessageBox.Show("This profile already exists!" & vbNewLine & vbNewLine & "Profile update?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
 
-                If result = MsgBoxResult.Yes Then
+                If result = MsgBoxResult.Yes AndAlso My.Computer.FileSystem.FileExists(HomeFolder & "\settings.xml") Then
 
                     ' Deleted first because CopyFile would throw on an existing target.
                     My.Computer.FileSystem.DeleteFile(HomeFolder & "\" & "Profiles by selbeto" & "\" & name_proffile & ".sdm")

@@ -113,7 +113,7 @@ Partial Public Class Form1
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") Then
                 Dim Result As MsgBoxResult = MessageBox.Show("This profile already exists!" + vbCrLf + vbCrLf + "Profile update?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-                If Result = MsgBoxResult.Yes Then
+                If Result = MsgBoxResult.Yes AndAlso My.Computer.FileSystem.FileExists(HomeFolder & "\settings.xml") Then
                     My.Computer.FileSystem.DeleteFile(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm")
                     My.Computer.FileSystem.CopyFile(HomeFolder & "\settings.xml", HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm")
                     MsgBox("Profile update!", 64)
@@ -283,9 +283,9 @@ Partial Public Class Form1
             COMPO_BOX_NAME_PROFF2.Select()
         ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") = False Then
             MsgBox("This Profile Not Exist!", 16)
-            get_proffiles()
-            COMPO_BOX_NAME_PROFF.Text = "Select Profile"
-            COMPO_BOX_NAME_PROFF.Select()
+            get_proffiles2()
+            COMPO_BOX_NAME_PROFF2.Text = "Select Profile"
+            COMPO_BOX_NAME_PROFF2.Select()
         ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") Then
             ' If koumpi is outside 1 to 5, no slot changes, but the settings are still saved and
             ' the panels still refresh.
@@ -417,6 +417,7 @@ Partial Public Class Form1
 
     End Sub
     Private Sub PanelBarraTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles bara_panel.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Releasing mouse capture first lets the system start its own move loop; otherwise the
         ' panel keeps the mouse and the window does not follow the drag.
         ReleaseCapture()

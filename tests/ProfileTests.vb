@@ -24,6 +24,11 @@ Public Class ProfileTests
             vdj.Answer(DialogResult.Yes)
             Assert.Equal("Profile update!", Create(vdj, form, "Club"))
             Assert.Equal("<settings>new</settings>", File.ReadAllText(profile))
+
+            File.Delete(Path.Combine(vdj.Home, "settings.xml"))
+            vdj.Answer(DialogResult.Yes)
+            Create(vdj, form, "Club")
+            Assert.Equal("<settings>new</settings>", File.ReadAllText(profile))
         End Using
     End Sub
 
@@ -48,6 +53,15 @@ Public Class ProfileTests
             Create(vdj, form, "Club")
             vdj.Pump(Function() vdj.Said.Last() = "new profile was saved!")
             Assert.True(running.HasExited)
+            Assert.Equal(Vdj.Sample(), File.ReadAllText(Path.Combine(vdj.Profiles, "Club.sdm")))
+
+            File.Delete(Path.Combine(vdj.Home, "settings.xml"))
+            running = Process.Start(Path.Combine(vdj.Run64, "virtualdj8.exe"))
+            vdj.Pump(Function() Process.GetProcessesByName("virtualdj8").Length > 0)
+            vdj.Answer(DialogResult.Yes)
+            vdj.Answer(DialogResult.Yes)
+            Create(vdj, form, "Club")
+            vdj.Pump(Function() running.HasExited AndAlso Not form.Timer3.Enabled)
             Assert.Equal(Vdj.Sample(), File.ReadAllText(Path.Combine(vdj.Profiles, "Club.sdm")))
         End Using
     End Sub
