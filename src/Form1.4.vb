@@ -284,8 +284,6 @@ Partial Public Class Form1
         ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") = False Then
             MsgBox("This Profile Not Exist!", 16)
             get_proffiles2()
-            COMPO_BOX_NAME_PROFF2.Text = "Select Profile"
-            COMPO_BOX_NAME_PROFF2.Select()
         ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") Then
             ' If koumpi is outside 1 to 5, no slot changes, but the settings are still saved and
             ' the panels still refresh.
