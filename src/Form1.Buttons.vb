@@ -16,15 +16,14 @@ Partial Public Class Form1
         ' only agree to close the software or cancel.
         If vdj8maim.Length > 0 Then
             If name_proffile = "" Then
-                ' In MsgBox, style 16 shows the critical icon and style 64 the information icon.
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Select Profile" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Empty" Then
-                MsgBox("the profile may not have this name!", 16)
+                MsgBox("the profile may not have this name!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             Else
@@ -34,19 +33,19 @@ Partial Public Class Form1
                 If Result = MsgBoxResult.Yes Then
                     Timer3.Start()
                 Else
-                    MsgBox("the profile cannot be created or upgraded!", 16)
+                    MsgBox("the profile cannot be created or upgraded!", MsgBoxStyle.Critical)
                 End If
             End If
         ElseIf vdj8beta.Length > 0 Then
             If name_proffile = "" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Select Profile" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Empty" Then
-                MsgBox("the profile may not have this name!", 16)
+                MsgBox("the profile may not have this name!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             Else
@@ -54,19 +53,19 @@ Partial Public Class Form1
                 If Result = MsgBoxResult.Yes Then
                     Timer3.Start()
                 Else
-                    MsgBox("the profile cannot be created or upgraded!", 16)
+                    MsgBox("the profile cannot be created or upgraded!", MsgBoxStyle.Critical)
                 End If
             End If
         ElseIf vdjmain.Length > 0 Then
             If name_proffile = "" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Select Profile" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Empty" Then
-                MsgBox("the profile may not have this name!", 16)
+                MsgBox("the profile may not have this name!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             Else
@@ -74,19 +73,19 @@ Partial Public Class Form1
                 If Result = MsgBoxResult.Yes Then
                     Timer3.Start()
                 Else
-                    MsgBox("the profile cannot be created or upgraded!", 16)
+                    MsgBox("the profile cannot be created or upgraded!", MsgBoxStyle.Critical)
                 End If
             End If
         ElseIf vdjbeta.Length > 0 Then
             If name_proffile = "" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Select Profile" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Empty" Then
-                MsgBox("the profile may not have this name!", 16)
+                MsgBox("the profile may not have this name!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             Else
@@ -94,21 +93,21 @@ Partial Public Class Form1
                 If Result = MsgBoxResult.Yes Then
                     Timer3.Start()
                 Else
-                    MsgBox("the profile cannot be created or upgraded!", 16)
+                    MsgBox("the profile cannot be created or upgraded!", MsgBoxStyle.Critical)
                 End If
             End If
         Else
             ' Names are checked in order: empty, the "Select Profile" placeholder, then the
             ' reserved name "Empty". Only then is the profiles folder looked at.
             If name_proffile = "" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Select Profile" Then
-                MsgBox("profile is not selected!", 16)
+                MsgBox("profile is not selected!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf name_proffile = "Empty" Then
-                MsgBox("the profile may not have this name!", 16)
+                MsgBox("the profile may not have this name!", MsgBoxStyle.Critical)
                 COMPO_BOX_NAME_PROFF.Text = ""
                 COMPO_BOX_NAME_PROFF.Select()
             ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") Then
@@ -116,7 +115,7 @@ Partial Public Class Form1
                 If Result = MsgBoxResult.Yes AndAlso My.Computer.FileSystem.FileExists(HomeFolder & "\settings.xml") Then
                     My.Computer.FileSystem.DeleteFile(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm")
                     My.Computer.FileSystem.CopyFile(HomeFolder & "\settings.xml", HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm")
-                    MsgBox("Profile update!", 64)
+                    MsgBox("Profile update!", MsgBoxStyle.Information)
                     COMPO_BOX_NAME_PROFF.Text = "Select Profile"
                     COMPO_BOX_NAME_PROFF.Select()
                 End If
@@ -125,7 +124,7 @@ Partial Public Class Form1
                 End If
             ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\settings.xml") Then
                 My.Computer.FileSystem.CopyFile(HomeFolder & "\settings.xml", HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm")
-                MsgBox("new profile was saved!", 64)
+                MsgBox("new profile was saved!", MsgBoxStyle.Information)
                 get_proffiles()
                 ' The combo box goes back to the placeholder text, so a second click on create
                 ' without choosing again is rejected.
@@ -276,13 +275,13 @@ Partial Public Class Form1
 
         name_proffile = COMPO_BOX_NAME_PROFF2.Text
         If name_proffile = "" Then
-            MsgBox("profile is not selected!", 16)
+            MsgBox("profile is not selected!", MsgBoxStyle.Critical)
             COMPO_BOX_NAME_PROFF2.Select()
         ElseIf name_proffile = "Select Profile" Then
-            MsgBox("profile is not selected!", 16)
+            MsgBox("profile is not selected!", MsgBoxStyle.Critical)
             COMPO_BOX_NAME_PROFF2.Select()
         ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") = False Then
-            MsgBox("This Profile Not Exist!", 16)
+            MsgBox("This Profile Not Exist!", MsgBoxStyle.Critical)
             get_proffiles2()
         ElseIf My.Computer.FileSystem.FileExists(HomeFolder & "\Profiles by selbeto\" & name_proffile & ".sdm") Then
             ' If koumpi is outside 1 to 5, no slot changes, but the settings are still saved and

@@ -322,13 +322,13 @@ Partial Public Class Form1
                     If My.Computer.FileSystem.FileExists(RunFolder64 & "\" & vdj64beta_EXE & ".exe") Then
 
 
-                        MsgBox("virtualdj8 beta.exe program not found!" & vbCrLf & vbCrLf & "but was found and will be opened the virtualdj8_64 program ", 48)
+                        MsgBox("virtualdj8 beta.exe program not found!" & vbCrLf & vbCrLf & "but was found and will be opened the virtualdj8_64 program ", MsgBoxStyle.Exclamation)
 
                         Process.Start(RunFolder64 & "\" & vdj64beta_EXE & ".exe")
 
                     Else
 
-                        MsgBox("virtualdj8 beta.exe program not found!" & vbCrLf & vbCrLf & "and will open the virtualdj8 program ", 48)
+                        MsgBox("virtualdj8 beta.exe program not found!" & vbCrLf & vbCrLf & "and will open the virtualdj8 program ", MsgBoxStyle.Exclamation)
 
                         ' This last fallback is started without checking that the file exists.
                         Process.Start(RunFolder & "\" & vdj_EXE & ".exe")
@@ -351,13 +351,13 @@ Partial Public Class Form1
                     ' The 64-bit beta is missing, so the 32-bit beta is tried next.
                     If My.Computer.FileSystem.FileExists(RunFolder & "\" & vdjbeta_EXE & ".exe") Then
 
-                        MsgBox("virtualdj64 beta.exe program not found!" & vbCrLf & vbCrLf & "but was found and will be opened the virtualdj8 beta program ", 48)
+                        MsgBox("virtualdj64 beta.exe program not found!" & vbCrLf & vbCrLf & "but was found and will be opened the virtualdj8 beta program ", MsgBoxStyle.Exclamation)
 
                         Process.Start(RunFolder & "\" & vdjbeta_EXE & ".exe")
 
                     Else
 
-                        MsgBox("virtualdj 64 beta.exe program not found!" & vbCrLf & vbCrLf & "and will open the virtualdj 64 program ", 48)
+                        MsgBox("virtualdj 64 beta.exe program not found!" & vbCrLf & vbCrLf & "and will open the virtualdj 64 program ", MsgBoxStyle.Exclamation)
 
                         ' This last fallback is started without checking that the file exists.
                         Process.Start(RunFolder64 & "\" & vdj64_EXE & ".exe")
@@ -382,7 +382,7 @@ Partial Public Class Form1
 
                 Else
 
-                    MsgBox("virtualdj8.exe program not found!", 48)
+                    MsgBox("virtualdj8.exe program not found!", MsgBoxStyle.Exclamation)
 
                 End If
 
@@ -399,7 +399,7 @@ Partial Public Class Form1
                 Else
 
 
-                    MsgBox("virtualdj 64.exe program not found!", 48)
+                    MsgBox("virtualdj 64.exe program not found!", MsgBoxStyle.Exclamation)
 
                 End If
 
