@@ -22,8 +22,6 @@ Partial Public Class Form1
     Dim vdj64_EXE As String
     Dim vdj64beta_EXE As String
 
-    Dim strFileName As String
-
     Private components As System.ComponentModel.IContainer
 
     Public Sub New()
@@ -135,8 +133,6 @@ Partial Public Class Form1
             memoNode.AppendChild(newOldCard)
 
         End If
-
-        Dim colornode = doc.SelectSingleNode("/Memory/color")
 
         For Each nodeElement12 As XmlNode In doc.GetElementsByTagName("skin_color")
             nodeElement12.InnerText = My.Settings.skin_color
